@@ -337,8 +337,8 @@ Public Class Form1
                         Dim computer As ComputerPrincipal = ComputerPrincipal.FindByIdentity(context, selectedDevice)
                         computer.Delete()
 
-                        ' Only the visible item is removed. originalItems still holds it, so a
-                        ' filter change shows it again until sorgula runs.
+                        ' The item leaves the filters' snapshot too, so no filter change shows it again.
+                        originalItems.Remove(lstDevices.SelectedItems(0))
                         lstDevices.SelectedItems(0).Remove()
                         MessageBox.Show("Bilgisayar silindi.", "Bilgi", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     End Using
@@ -373,7 +373,8 @@ Public Class Form1
                         Dim computer As ComputerPrincipal = ComputerPrincipal.FindByIdentity(context, selectedDevice)
                         computer.Delete()
 
-                        ' The same applies to lstch and originalItems2 until tumcihazsorgula runs.
+                        ' The same applies to lstch and originalItems2.
+                        originalItems2.Remove(lstch.SelectedItems(0))
                         lstch.SelectedItems(0).Remove()
                         MessageBox.Show("Bilgisayar silindi.", "Bilgi", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     End Using
@@ -717,8 +718,8 @@ Public Class Form1
             For Each result As UserPrincipal In searcher.FindAll()
 
                 Dim Alastlogon As DateTime? = result.LastLogon
-                ' LastLogon is Nothing for a user with no recorded logon. .Value then throws, and
-                ' the outer Catch shows the connection message, ending the list.
+                ' LastLogon is Nothing for a user with no recorded logon; such a user is passed over.
+                If Not Alastlogon.HasValue Then Continue For
                 Dim interva As DateTime = Alastlogon.Value
                 ' Lists users whose last logon is on or before now minus the chosen days. With 30
                 ' days, a logon 45 days ago is listed and one 10 days ago is not. SelectedItem is

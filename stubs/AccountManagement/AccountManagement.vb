@@ -23,11 +23,9 @@ Namespace System.DirectoryServices.AccountManagement
 
         Friend Function Search(filter As String) As List(Of DirectoryEntry)
             Dim found As New List(Of DirectoryEntry)
-            Using searcher As New DirectorySearcher(Root, filter)
-                For Each result As SearchResult In searcher.FindAll()
-                    found.Add(result.GetDirectoryEntry())
-                Next
-            End Using
+            For Each result As SearchResult In New DirectorySearcher(Root, filter).FindAll()
+                found.Add(result.GetDirectoryEntry())
+            Next
             Return found
         End Function
 
