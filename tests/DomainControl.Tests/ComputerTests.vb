@@ -30,19 +30,26 @@ Public Class ComputerTests
     End Sub
 
     <Fact>
-    Public Sub EnableAndDisableChangeTheAccount()
+    Public Sub EnableMakesTheSelectedComputerActive()
         Using window As New MainWindow()
             window.Connect()
             window.Click(window.Form.TmcSorgula)
             MainWindow.Row(window.Form.lstch, "PC-STALE").Selected = True
             window.Click(window.Form.TmcAktifet)
             Assert.Equal("Aktif", MainWindow.Row(window.Form.lstch, "PC-STALE").SubItems(2).Text)
+            Assert.Equal({"Cihaz Aktif edildi"}, window.Messages)
+        End Using
+    End Sub
 
+    <Fact>
+    Public Sub DisableMakesTheSelectedComputerPassive()
+        Using window As New MainWindow()
+            window.Connect()
             window.Click(window.Form.Csorgula)
             MainWindow.Row(window.Form.lstDevices, "PC-OLD").Selected = True
             window.Click(window.Form.Cpasifet)
             Assert.Equal("Pasif", MainWindow.Row(window.Form.lstDevices, "PC-OLD").SubItems(2).Text)
-            Assert.Equal({"Cihaz Aktif edildi", "Cihaz Pasif edildi"}, window.Messages)
+            Assert.Equal({"Cihaz Pasif edildi"}, window.Messages)
         End Using
     End Sub
 

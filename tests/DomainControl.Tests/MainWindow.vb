@@ -1,8 +1,6 @@
 Imports System.IO
 Imports System.Reflection
 
-<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
-
 ''' <summary>
 ''' Opens Form1 the way the program does (its default instance, shown so that Load runs) in the
 ''' output folder, where the language files are. Message boxes that Form1 shows meanwhile are
@@ -16,7 +14,7 @@ Public Class MainWindow
     Private WithEvents answerer As New Timer With {.Interval = 50}
 
     Public Sub New(Optional language As String = Nothing)
-        Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
+        Environment.CurrentDirectory = Path.GetDirectoryName(GetType(MainWindow).Assembly.Location)
         If language IsNot Nothing Then File.WriteAllText("setting.ini", "language=" & language)
         Try
             Form.Show()
@@ -29,7 +27,7 @@ Public Class MainWindow
 
     ''' <summary>Starts the stand-in directory afresh from its seed and fills the three boxes.</summary>
     Public Sub Connect(Optional password As String = "secret")
-        Dim folder = New DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
+        Dim folder = New DirectoryInfo(Path.GetDirectoryName(GetType(MainWindow).Assembly.Location))
         Do Until File.Exists(Path.Combine(folder.FullName, "stubs", "ldap", "start.sh"))
             folder = folder.Parent
         Loop
