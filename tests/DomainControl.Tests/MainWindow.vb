@@ -4,13 +4,12 @@ Imports System.Reflection
 ''' <summary>
 ''' Opens Form1 the way the program does (its default instance, shown so that Load runs) in the
 ''' output folder, where the language files are. Message boxes that Form1 shows meanwhile are
-''' answered with Answer, and their texts are kept in Messages.
+''' answered Yes (or closed), and their texts are kept in Messages.
 ''' </summary>
 Public Class MainWindow
     Implements IDisposable
 
     Public ReadOnly Messages As New List(Of String)
-    Public Answer As DialogResult = DialogResult.Yes
     Private WithEvents answerer As New Timer With {.Interval = 50}
 
     Public Sub New(Optional language As String = Nothing)
@@ -25,7 +24,7 @@ Public Class MainWindow
         answerer.Start()
     End Sub
 
-    ''' <summary>Starts the stand-in directory afresh from its seed and fills the three boxes.</summary>
+    ''' <summary>Loads the stand-in directory's seed afresh and fills the three boxes.</summary>
     Public Sub Connect(Optional password As String = "secret")
         Dim folder = New DirectoryInfo(Path.GetDirectoryName(GetType(MainWindow).Assembly.Location))
         Do Until File.Exists(Path.Combine(folder.FullName, "stubs", "ldap", "start.sh"))
@@ -72,7 +71,7 @@ Public Class MainWindow
             Dim text = shown.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
             If text IsNot Nothing Then
                 Messages.Add(CStr(text.GetValue(shown)))
-                shown.DialogResult = If(Messages.Last().Contains("emin misiniz"), Answer, DialogResult.OK)
+                shown.DialogResult = DialogResult.Yes
                 Return
             End If
         Next
