@@ -76,13 +76,10 @@ Namespace System.DirectoryServices.AccountManagement
             entry.DeleteTree()
         End Sub
 
-        ''' <summary>The filter's own clauses: the name pattern and the enabled state.</summary>
+        ''' <summary>The filter's own clauses: the name pattern, and enabled accounts only when asked.</summary>
         Friend Function Clauses() As String
-            Dim filter = If(Name Is Nothing, "", "(cn=" & Name & ")")
-            If Enabled.HasValue Then
-                Dim disabled = "(userAccountControl:1.2.840.113556.1.4.803:=" & AccountDisable & ")"
-                filter &= If(Enabled.Value, "(!" & disabled & ")", disabled)
-            End If
+            Dim filter = "(cn=" & Name & ")"
+            If Enabled Then filter &= "(!(userAccountControl:1.2.840.113556.1.4.803:=" & AccountDisable & "))"
             Return filter
         End Function
     End Class
