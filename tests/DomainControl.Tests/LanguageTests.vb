@@ -37,6 +37,13 @@ Public Class LanguageTests
             window.Form.HakkımdaTo.PerformClick()
             Assert.True(window.Help.Visible)
             Assert.True(Global.DomainControl.My.MyProject.Forms.hakkimda.Visible)
+
+            window.Help.Close()
+            window.Form.YardımTo.PerformClick()
+            Assert.True(window.Help.Visible)
+            Assert.Equal("Yardım", window.Help.Label1.Text)
+            Assert.Equal("Sekmeler", window.Help.GBox1.Text)
+            Assert.StartsWith("Önce üstteki kutulara", window.Help.Gboxl1.Text)
         End Using
     End Sub
 End Class
