@@ -434,7 +434,9 @@ Public Class Form1
 
 
                 ' son login
-                Dim lastLogonTimestamp = DateTime.FromFileTime(commuer.Properties("lastLogonTimestamp")(0))
+                ' A computer that has never logged on has no lastLogonTimestamp; it counts as 0
+                ' (1601-01-01), so it is listed as not seen.
+                Dim lastLogonTimestamp = DateTime.FromFileTime(If(commuer.Properties.Contains("lastLogonTimestamp"), commuer.Properties("lastLogonTimestamp")(0), 0))
                 Dim lastLogonInterval = DateTime.Now - lastLogonTimestamp
 
                 ' combo is the chosen day count. With 30, a computer last seen 31.5 days ago is
@@ -519,7 +521,7 @@ Public Class Form1
 
 
                 ' son login kısmı
-                Dim lastLogonTimestamp = DateTime.FromFileTime(commuer.Properties("lastLogonTimestamp")(0))
+                Dim lastLogonTimestamp = DateTime.FromFileTime(If(commuer.Properties.Contains("lastLogonTimestamp"), commuer.Properties("lastLogonTimestamp")(0), 0))
                 Dim lastLogonInterval = DateTime.Now - lastLogonTimestamp
 
                 ' Only an interval of exactly zero is skipped, so this list ignores the day combo
@@ -579,10 +581,11 @@ Public Class Form1
             Dim password = txtPassword.Text
 
 
-            Dim domainContext As New PrincipalContext(ContextType.Domain, domain, username, password)
-            Dim computer As ComputerPrincipal = ComputerPrincipal.FindByIdentity(domainContext, hostname)
-            computer.Enabled = False
-            computer.Save()
+            Using domainContext As New PrincipalContext(ContextType.Domain, domain, username, password)
+                Dim computer As ComputerPrincipal = ComputerPrincipal.FindByIdentity(domainContext, hostname)
+                computer.Enabled = False
+                computer.Save()
+            End Using
 
             ' Re-querying rebuilds lstDevices and originalItems. Any search text or checkbox
             ' filter is no longer applied to what is shown.
@@ -610,10 +613,11 @@ Public Class Form1
             Dim username = txtUsername.Text
             Dim password = txtPassword.Text
 
-            Dim domainContext As New PrincipalContext(ContextType.Domain, domain, username, password)
-            Dim computer As ComputerPrincipal = ComputerPrincipal.FindByIdentity(domainContext, hostname)
-            computer.Enabled = False
-            computer.Save()
+            Using domainContext As New PrincipalContext(ContextType.Domain, domain, username, password)
+                Dim computer As ComputerPrincipal = ComputerPrincipal.FindByIdentity(domainContext, hostname)
+                computer.Enabled = False
+                computer.Save()
+            End Using
 
             ' Refreshing lstch makes the Durum column show the new state.
             tumcihazsorgula()
@@ -760,10 +764,11 @@ Public Class Form1
             Dim username = txtUsername.Text
             Dim password = txtPassword.Text
 
-            Dim domainContext As New PrincipalContext(ContextType.Domain, domain, username, password)
-            Dim computer As ComputerPrincipal = ComputerPrincipal.FindByIdentity(domainContext, hostname)
-            computer.Enabled = True
-            computer.Save()
+            Using domainContext As New PrincipalContext(ContextType.Domain, domain, username, password)
+                Dim computer As ComputerPrincipal = ComputerPrincipal.FindByIdentity(domainContext, hostname)
+                computer.Enabled = True
+                computer.Save()
+            End Using
 
             tumcihazsorgula()
             System.Windows.Forms.MessageBox.Show("Cihaz Aktif edildi", "Bilgi",
@@ -787,10 +792,11 @@ Public Class Form1
             Dim username = txtUsername.Text
             Dim password = txtPassword.Text
 
-            Dim domainContext As New PrincipalContext(ContextType.Domain, domain, username, password)
-            Dim computer As ComputerPrincipal = ComputerPrincipal.FindByIdentity(domainContext, hostname)
-            computer.Enabled = True
-            computer.Save()
+            Using domainContext As New PrincipalContext(ContextType.Domain, domain, username, password)
+                Dim computer As ComputerPrincipal = ComputerPrincipal.FindByIdentity(domainContext, hostname)
+                computer.Enabled = True
+                computer.Save()
+            End Using
 
             sorgula()
             System.Windows.Forms.MessageBox.Show("Cihaz Aktif edildi", "Bilgi",

@@ -12,9 +12,11 @@ base="dc=corp,dc=local"
 # A Windows FILETIME: 100-nanosecond steps since 1601-01-01, DAYS days ago.
 filetime() { echo $(( ($(date +%s) - $1 * 86400 + 11644473600) * 10000000 )); }
 
-computer() { # name, days since last logon, userAccountControl, dNSHostName
-  printf 'dn: cn=%s,%s\nobjectClass: computer\ncn: %s\nsAMAccountName: %s$\nuserAccountControl: %s\nlastLogonTimestamp: %s\ndNSHostName: %s\n\n' \
-    "$1" "$base" "$1" "$1" "$3" "$(filetime "$2")" "$4"
+computer() { # name, days since last logon (- for never), userAccountControl, dNSHostName
+  printf 'dn: cn=%s,%s\nobjectClass: computer\ncn: %s\nsAMAccountName: %s$\nuserAccountControl: %s\ndNSHostName: %s\n' \
+    "$1" "$base" "$1" "$1" "$3" "$4"
+  [ "$2" = - ] || printf 'lastLogonTimestamp: %s\n' "$(filetime "$2")"
+  echo
 }
 user() { # name, days since last logon (- for never), userAccountControl, lockoutTime
   printf 'dn: cn=%s,%s\nobjectClass: user\ncn: %s\nsAMAccountName: %s\nuserAccountControl: %s\nlockoutTime: %s\n' \
@@ -28,6 +30,7 @@ seed() {
   computer PC-WEEKS 14 4096 pc-weeks.corp.invalid
   computer PC-OLD 45 4096 localhost
   computer PC-STALE 200 4098 pc-stale.corp.invalid
+  computer PC-NEW - 4096 pc-new.corp.invalid
   user "Ayse Recent" ayse 2 512 0
   user "Burak Stale" burak 45 512 0
   user "Cem Disabled" cem 120 514 0

@@ -7,8 +7,8 @@ Public Class ComputerTests
             window.Connect()
             window.Form.Ccombo.SelectedItem = "30"
             window.Click(window.Form.Csorgula)
-            Assert.Equal({"PC-OLD", "PC-STALE"}, MainWindow.Names(window.Form.lstDevices).OrderBy(Function(n) n))
-            Assert.Equal("2", window.Form.l1.Text)
+            Assert.Equal({"PC-NEW", "PC-OLD", "PC-STALE"}, MainWindow.Names(window.Form.lstDevices).OrderBy(Function(n) n))
+            Assert.Equal("3", window.Form.l1.Text)
             Assert.Empty(window.Messages)
         End Using
     End Sub
@@ -19,8 +19,8 @@ Public Class ComputerTests
             window.Connect()
             window.Click(window.Form.TmcSorgula)
             Dim list = window.Form.lstch
-            Assert.Equal(4, list.Items.Count)
-            Assert.Equal("4", window.Form.l1.Text)
+            Assert.Equal(5, list.Items.Count)
+            Assert.Equal("5", window.Form.l1.Text)
             Assert.Equal("127.0.0.1", MainWindow.Row(list, "PC-OLD").SubItems(1).Text)
             Assert.Equal("Aktif", MainWindow.Row(list, "PC-OLD").SubItems(2).Text)
             Assert.Equal("pc-weeks.corp.invalid", MainWindow.Row(list, "PC-WEEKS").SubItems(1).Text)
@@ -70,9 +70,9 @@ Public Class ComputerTests
             window.Click(window.Form.TmcSil)
             window.Form.TmcCheck.Checked = True
             window.Form.TmcCheck.Checked = False
-            Assert.Equal({"PC-RECENT", "PC-STALE"}, MainWindow.Names(window.Form.lstch).OrderBy(Function(n) n))
+            Assert.Equal({"PC-NEW", "PC-RECENT", "PC-STALE"}, MainWindow.Names(window.Form.lstch).OrderBy(Function(n) n))
             window.Click(window.Form.TmcSorgula)
-            Assert.Equal(2, window.Form.lstch.Items.Count)
+            Assert.Equal(3, window.Form.lstch.Items.Count)
         End Using
     End Sub
 
@@ -90,7 +90,7 @@ Public Class ComputerTests
             window.Form.Cchek.Checked = True
             Assert.Equal({"PC-STALE"}, MainWindow.Names(list))
             window.Form.Cchek.Checked = False
-            Assert.Equal(3, list.Items.Count)
+            Assert.Equal(4, list.Items.Count)
         End Using
     End Sub
 
