@@ -12,7 +12,7 @@ Imports Guna
 Public Class Form1
 
 
-    ' Text box'u arama yaptýğýmýzda listviewde yeni bir liste oluştur.
+    ' Text box'u arama yaptığımızda listviewde yeni bir liste oluştur.
     Private originalItems As New List(Of ListViewItem)
     Private originalItems2 As New List(Of ListViewItem)
 
@@ -109,16 +109,16 @@ Public Class Form1
         Dim CpasifetText As String = CpasifetNode.InnerText
 
         Dim CsilNode As XmlNode = languageXml.SelectSingleNode("/language/Csil")
-        Dim Csiil As String = CsilNode.InnerText
+        Dim CsilText As String = CsilNode.InnerText
 
-        Dim CdomainsNode As XmlNode = languageXml.SelectSingleNode("/language/Chipara")
-        Dim ChiparaText As String = CdomainsNode.InnerText
+        Dim ChiparaNode As XmlNode = languageXml.SelectSingleNode("/language/Chipara")
+        Dim ChiparaText As String = ChiparaNode.InnerText
 
-        Dim TdomainsNode As XmlNode = languageXml.SelectSingleNode("/language/Tmipara")
-        Dim TmiparaText As String = TdomainsNode.InnerText
+        Dim TmiparaNode As XmlNode = languageXml.SelectSingleNode("/language/Tmipara")
+        Dim TmiparaText As String = TmiparaNode.InnerText
 
-        Dim GünCNode As XmlNode = languageXml.SelectSingleNode("/language/Cgün")
-        Dim CgünText As String = GünCNode.InnerText
+        Dim CgünNode As XmlNode = languageXml.SelectSingleNode("/language/Cgün")
+        Dim CgünText As String = CgünNode.InnerText
 
         Dim CchekNode As XmlNode = languageXml.SelectSingleNode("/language/Cchek")
         Dim CchekText As String = CchekNode.InnerText
@@ -196,7 +196,7 @@ Public Class Form1
         Dim TabP3Text As String = TabP3Node.InnerText
 
 
-        ' Oku ve listview kolon baģlıklarını deüiģtir
+        ' Oku ve listview kolon başlıklarını değiştir
         Dim Dcolumn0Node As XmlNode = languageXml.SelectSingleNode("/language/lstDevicesC0")
         Dim Dcolumn0 As String = Dcolumn0Node.InnerText
 
@@ -231,21 +231,21 @@ Public Class Form1
         Dim columnuser3 As String = columnuser3Node.InnerText
 
 
-        Dim labl As XmlNode = languageXml.SelectSingleNode("/language/labl")
-        Dim Label1 As String = labl.InnerText
+        Dim lablNode As XmlNode = languageXml.SelectSingleNode("/language/labl")
+        Dim lablText As String = lablNode.InnerText
 
-        Dim Gbox1 As XmlNode = languageXml.SelectSingleNode("/language/GBox1")
-        Dim Gboxx1 As String = Gbox1.InnerText
+        Dim GBox1Node As XmlNode = languageXml.SelectSingleNode("/language/GBox1")
+        Dim GBox1Text As String = GBox1Node.InnerText
 
-        Dim Gboxl As XmlNode = languageXml.SelectSingleNode("/language/Gboxlabel")
-        Dim GboxlL As String = Gboxl.InnerText
+        Dim GboxlabelNode As XmlNode = languageXml.SelectSingleNode("/language/Gboxlabel")
+        Dim GboxlabelText As String = GboxlabelNode.InnerText
 
         ' Oku ve UI elemanlarına ata
-        ' buton yazarları birbirine eģit yap
+        ' buton yazarları birbirine eşit yap
         Csorgula.Text = CsorgulaText
         Caktifet.Text = CaktifetText
         Cpasifet.Text = CpasifetText
-        Csil.Text = Csiil
+        Csil.Text = CsilText
         Cchek.Text = CchekText
         txtdomain.PlaceholderText = txtdomainText
         txtUsername.PlaceholderText = txtUsernameText
@@ -304,9 +304,9 @@ Public Class Form1
         lstuser.Columns(2).Text = chcolumn2
 
         'Yardım düzenle
-        yardim.Label1.Text = Label1
-        yardim.GBox1.Text = Gboxx1
-        yardim.Gboxl1.Text = GboxlL
+        yardim.Label1.Text = lablText
+        yardim.GBox1.Text = GBox1Text
+        yardim.Gboxl1.Text = GboxlabelText
 
 
     End Sub
