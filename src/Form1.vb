@@ -410,21 +410,21 @@ Public Class Form1
 
             ' This loop runs on the UI thread with one directory bind and one DNS lookup per
             ' computer, so the window does not repaint until it ends.
-            For Each commuer As SearchResult In directorysearch.FindAll()
+            For Each computer As SearchResult In directorysearch.FindAll()
 
                 ' ip göstermek için islem
-                Dim ipAddrest As String = "IP Adres Bilinmiyor"
+                Dim addressText As String = "IP Adres Bilinmiyor"
                 Try
 
-                    Dim computerEntry As DirectoryEntry = commuer.GetDirectoryEntry()
+                    Dim computerEntry As DirectoryEntry = computer.GetDirectoryEntry()
                     ' If dNSHostName is missing this throws, and the cell keeps the "unknown"
                     ' text. If the host name is read but DNS fails, the cell shows the host name
                     ' instead, which is what the dd1 message refers to.
-                    ipAddrest = computerEntry.Properties("dNSHostName").Value.ToString()
+                    addressText = computerEntry.Properties("dNSHostName").Value.ToString()
                     ' Only the first IPv4 address is kept. First throws when a host has none, so
                     ' the cell falls back to the host name.
-                    Dim ipAddress As IPAddress = Dns.GetHostAddresses(ipAddrest).Where(Function(addr) addr.AddressFamily = AddressFamily.InterNetwork).First()
-                    ipAddrest = ipAddress.ToString()
+                    Dim ipAddress As IPAddress = Dns.GetHostAddresses(addressText).Where(Function(addr) addr.AddressFamily = AddressFamily.InterNetwork).First()
+                    addressText = ipAddress.ToString()
                 Catch ex As Exception
 
                     ' dd1 keeps this text, and no query here clears it.
@@ -436,18 +436,18 @@ Public Class Form1
                 ' son login
                 ' A computer that has never logged on has no lastLogonTimestamp; it counts as 0
                 ' (1601-01-01), so it is listed as not seen.
-                Dim lastLogonTimestamp = DateTime.FromFileTime(If(commuer.Properties.Contains("lastLogonTimestamp"), commuer.Properties("lastLogonTimestamp")(0), 0))
+                Dim lastLogonTimestamp = DateTime.FromFileTime(If(computer.Properties.Contains("lastLogonTimestamp"), computer.Properties("lastLogonTimestamp")(0), 0))
                 Dim lastLogonInterval = DateTime.Now - lastLogonTimestamp
 
                 ' combo is the chosen day count. With 30, a computer last seen 31.5 days ago is
                 ' listed and one seen 29.9 days ago is not.
                 If lastLogonInterval.TotalDays >= combo Then
 
-                    Dim Newcomputer As New ListViewItem(commuer.Properties("cn")(0).ToString())
-                    Newcomputer.SubItems.Add(ipAddrest)
+                    Dim Newcomputer As New ListViewItem(computer.Properties("cn")(0).ToString())
+                    Newcomputer.SubItems.Add(addressText)
 
                     'Durum kontol et
-                    If (commuer.Properties.Item("userAccountControl")(0) And 2) = 2 Then
+                    If (computer.Properties.Item("userAccountControl")(0) And 2) = 2 Then
                         Newcomputer.SubItems.Add("Pasif")
                         Newcomputer.ForeColor = Color.White
                         Newcomputer.BackColor = Color.Black
@@ -501,18 +501,18 @@ Public Class Form1
             Dim directorysearch As New DirectorySearcher(directoryEntry)
             directorysearch.Filter = "(objectClass=computer)"
 
-            For Each commuer As SearchResult In directorysearch.FindAll()
+            For Each computer As SearchResult In directorysearch.FindAll()
 
 
                 ' ip göstermek için islem kısmı
-                Dim ipAddrest As String = "IP Bilinmiyor"
+                Dim addressText As String = "IP Bilinmiyor"
 
                 Try
 
-                    Dim computerEntry As DirectoryEntry = commuer.GetDirectoryEntry()
-                    ipAddrest = computerEntry.Properties("dNSHostName").Value.ToString()
-                    Dim ipAddress As IPAddress = Dns.GetHostAddresses(ipAddrest).Where(Function(addr) addr.AddressFamily = AddressFamily.InterNetwork).First()
-                    ipAddrest = ipAddress.ToString()
+                    Dim computerEntry As DirectoryEntry = computer.GetDirectoryEntry()
+                    addressText = computerEntry.Properties("dNSHostName").Value.ToString()
+                    Dim ipAddress As IPAddress = Dns.GetHostAddresses(addressText).Where(Function(addr) addr.AddressFamily = AddressFamily.InterNetwork).First()
+                    addressText = ipAddress.ToString()
                 Catch ex As Exception
 
                     dd1.Text = "Bazı cihazların ip adresleri Bulunamadı.Etki Alanı Adresi alındı"
@@ -521,18 +521,18 @@ Public Class Form1
 
 
                 ' son login kısmı
-                Dim lastLogonTimestamp = DateTime.FromFileTime(If(commuer.Properties.Contains("lastLogonTimestamp"), commuer.Properties("lastLogonTimestamp")(0), 0))
+                Dim lastLogonTimestamp = DateTime.FromFileTime(If(computer.Properties.Contains("lastLogonTimestamp"), computer.Properties("lastLogonTimestamp")(0), 0))
                 Dim lastLogonInterval = DateTime.Now - lastLogonTimestamp
 
                 ' Only an interval of exactly zero is skipped, so this list ignores the day combo
                 ' and shows computers of any age.
                 If lastLogonInterval.TotalDays = 0 Then Continue For
 
-                Dim Newcomputer As New ListViewItem(commuer.Properties("cn")(0).ToString())
-                Newcomputer.SubItems.Add(ipAddrest)
+                Dim Newcomputer As New ListViewItem(computer.Properties("cn")(0).ToString())
+                Newcomputer.SubItems.Add(addressText)
 
                 'Durum kontol kısmı
-                If (commuer.Properties.Item("userAccountControl")(0) And 2) = 2 Then
+                If (computer.Properties.Item("userAccountControl")(0) And 2) = 2 Then
                     Newcomputer.SubItems.Add("Pasif")
                     Newcomputer.ForeColor = Color.White
                     Newcomputer.BackColor = Color.Black
@@ -721,17 +721,17 @@ Public Class Form1
 
             For Each result As UserPrincipal In searcher.FindAll()
 
-                Dim Alastlogon As DateTime? = result.LastLogon
+                Dim lastLogon As DateTime? = result.LastLogon
                 ' LastLogon is Nothing for a user with no recorded logon; such a user is passed over.
-                If Not Alastlogon.HasValue Then Continue For
-                Dim interva As DateTime = Alastlogon.Value
+                If Not lastLogon.HasValue Then Continue For
+                Dim lastLogonDate As DateTime = lastLogon.Value
                 ' Lists users whose last logon is on or before now minus the chosen days. With 30
                 ' days, a logon 45 days ago is listed and one 10 days ago is not. SelectedItem is
                 ' the combo's string, converted to a number late-bound.
-                If Not interva > Date.Now.AddDays(-Kcombo.SelectedItem) Then
+                If Not lastLogonDate > Date.Now.AddDays(-Kcombo.SelectedItem) Then
                     Dim item As New ListViewItem With {.Text = result.SamAccountName}
                     item.SubItems.Add(result.Name) ' Display Name
-                    item.SubItems.Add(interva)
+                    item.SubItems.Add(lastLogonDate)
                     lstuser.Items.Add(item)
                 End If
 
@@ -963,8 +963,6 @@ Public Class Form1
     Private Sub lstDevices_MouseClick(sender As Object, e As MouseEventArgs) Handles lstDevices.MouseClick
         If e.Button = MouseButtons.Right Then
 
-            Dim ı As ListViewItem = lstDevices.FocusedItem
-
             ' The menu opens only when the right-click lands on the focused item. Clicks on empty
             ' space are ignored.
             If lstDevices.FocusedItem IsNot Nothing AndAlso lstDevices.FocusedItem.Bounds.Contains(e.Location) Then
@@ -986,8 +984,6 @@ Public Class Form1
 
     Private Sub lstch_MouseClick(sender As Object, e As MouseEventArgs) Handles lstch.MouseClick
         If e.Button = MouseButtons.Right Then
-            Dim ı As ListViewItem = lstch.FocusedItem
-
             If lstch.FocusedItem IsNot Nothing AndAlso lstch.FocusedItem.Bounds.Contains(e.Location) Then
                 Dim contextMenu = New ContextMenu()
                 contextMenu.MenuItems.Add("Aktif Yap", New EventHandler(AddressOf MenuOption6))
