@@ -634,16 +634,16 @@ Public Class Form1
 
     End Sub
 
-    Private Sub Guna2Button1_Click(sender As Object, e As EventArgs) Handles Csorgula.Click
+    Private Sub Csorgula_Click(sender As Object, e As EventArgs) Handles Csorgula.Click
         sorgula()
     End Sub
 
-    Private Sub Guna2Button2_Click(sender As Object, e As EventArgs) Handles Csil.Click
+    Private Sub Csil_Click(sender As Object, e As EventArgs) Handles Csil.Click
         sil()
     End Sub
 
 
-    Private Sub Guna2Button3_Click(sender As Object, e As EventArgs) Handles Ksil.Click
+    Private Sub Ksil_Click(sender As Object, e As EventArgs) Handles Ksil.Click
         Try
             ' User deviceName and domain information from your UI elements
             Dim domain As String = txtdomain.Text
@@ -694,7 +694,7 @@ Public Class Form1
     ''' Lists enabled users whose last logon is older than the chosen number of days. The second
     ''' Clear below repeats the first one.
     ''' </summary>
-    Private Sub Guna2Button4_Click(sender As Object, e As EventArgs) Handles Ksorgula.Click
+    Private Sub Ksorgula_Click(sender As Object, e As EventArgs) Handles Ksorgula.Click
 
 
         Try
@@ -811,43 +811,43 @@ Public Class Form1
         End Try
     End Sub
 
-    Private Sub Guna2Button9_Click(sender As Object, e As EventArgs) Handles TmcAktifet.Click
+    Private Sub TmcAktifet_Click(sender As Object, e As EventArgs) Handles TmcAktifet.Click
         tmchzAktifet()
     End Sub
 
-    Private Sub Guna2Button10_Click(sender As Object, e As EventArgs) Handles Caktifet.Click
+    Private Sub Caktifet_Click(sender As Object, e As EventArgs) Handles Caktifet.Click
         secilenAktif()
     End Sub
 
-    Private Sub Guna2Button5_Click(sender As Object, e As EventArgs) Handles TmcSil.Click
+    Private Sub TmcSil_Click(sender As Object, e As EventArgs) Handles TmcSil.Click
         tmchzlarSil()
 
     End Sub
 
-    Private Sub Guna2Button6_Click(sender As Object, e As EventArgs) Handles TmcSorgula.Click
+    Private Sub TmcSorgula_Click(sender As Object, e As EventArgs) Handles TmcSorgula.Click
         tumcihazsorgula()
 
     End Sub
 
-    Private Sub Guna2Button7_Click(sender As Object, e As EventArgs) Handles TmcPasifet.Click
+    Private Sub TmcPasifet_Click(sender As Object, e As EventArgs) Handles TmcPasifet.Click
         tmchzlarPasif()
 
     End Sub
 
-    Private Sub Guna2Button8_Click(sender As Object, e As EventArgs) Handles Cpasifet.Click
+    Private Sub Cpasifet_Click(sender As Object, e As EventArgs) Handles Cpasifet.Click
         pasifyap()
 
     End Sub
 
 
-    Private Sub cihazara_TextChanged_1(sender As Object, e As EventArgs) Handles cihazara.TextChanged
-        View_Product_List(cihazara.Text)
+    Private Sub cihazara_TextChanged(sender As Object, e As EventArgs) Handles cihazara.TextChanged
+        FilterDevicesByName(cihazara.Text)
     End Sub
 
     ''' <summary>
     ''' Shows only the snapshot items whose name contains the typed text.
     ''' </summary>
-    Public Sub View_Product_List(pSearch As String)
+    Public Sub FilterDevicesByName(pSearch As String)
         If pSearch Is Nothing Then Throw New ArgumentNullException(NameOf(pSearch))
         lstDevices.Items.Clear()
 
@@ -863,14 +863,14 @@ Public Class Form1
     End Sub
 
 
-    Private Sub tmchara_TextChanged(sender As Object, e As EventArgs) Handles tmcAra.TextChanged
-        View_Product_List2(tmcAra.Text)
+    Private Sub tmcAra_TextChanged(sender As Object, e As EventArgs) Handles tmcAra.TextChanged
+        FilterAllComputersByName(tmcAra.Text)
     End Sub
 
     ''' <summary>
     ''' Shows only the lstch snapshot items whose name contains the typed text.
     ''' </summary>
-    Public Sub View_Product_List2(pSearch As String)
+    Public Sub FilterAllComputersByName(pSearch As String)
         If pSearch Is Nothing Then Throw New ArgumentNullException(NameOf(pSearch))
         lstch.Items.Clear()
 
@@ -883,10 +883,10 @@ Public Class Form1
     End Sub
 
     Private Sub Tmipara_TextChanged(sender As Object, e As EventArgs) Handles Tmipara.TextChanged
-        View_Product_List3(Tmipara.Text)
+        FilterAllComputersByIp(Tmipara.Text)
     End Sub
 
-    Public Sub View_Product_List3(pSearch As String)
+    Public Sub FilterAllComputersByIp(pSearch As String)
         If pSearch Is Nothing Then Throw New ArgumentNullException(NameOf(pSearch))
         lstch.Items.Clear()
 
@@ -901,9 +901,9 @@ Public Class Form1
     End Sub
 
     Private Sub Chipara_TextChanged(sender As Object, e As EventArgs) Handles Chipara.TextChanged
-        View_Product_List4(Chipara.Text)
+        FilterDevicesByIp(Chipara.Text)
     End Sub
-    Public Sub View_Product_List4(pSearch As String)
+    Public Sub FilterDevicesByIp(pSearch As String)
         If pSearch Is Nothing Then Throw New ArgumentNullException(NameOf(pSearch))
         lstDevices.Items.Clear()
 
@@ -915,7 +915,7 @@ Public Class Form1
         Next
     End Sub
 
-    Private Sub Guna2CheckBox1_CheckedChanged_1(sender As Object, e As EventArgs) Handles Cchek.CheckedChanged
+    Private Sub Cchek_CheckedChanged(sender As Object, e As EventArgs) Handles Cchek.CheckedChanged
 
         If Cchek.Checked Then
             ' seciliyse tüm cihazlar sorgula önceki sorguladan oluşan listewden itemleri al
@@ -940,7 +940,7 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub Guna2CheckBox2_CheckedChanged(sender As Object, e As EventArgs) Handles TmcCheck.CheckedChanged
+    Private Sub TmcCheck_CheckedChanged(sender As Object, e As EventArgs) Handles TmcCheck.CheckedChanged
         If TmcCheck.Checked Then
             ' seciliyse tum cihazlar listesi sorgula önceki sorguladan oluşan listewden itemleri al
             lstch.Items.Clear()
@@ -967,18 +967,18 @@ Public Class Form1
             ' space are ignored.
             If lstDevices.FocusedItem IsNot Nothing AndAlso lstDevices.FocusedItem.Bounds.Contains(e.Location) Then
                 Dim contextMenu = New ContextMenu()
-                contextMenu.MenuItems.Add("Aktif Yap", New EventHandler(AddressOf MenuOption5))
-                contextMenu.MenuItems.Add("Pasif Yap", New EventHandler(AddressOf MenuOption1))
-                contextMenu.MenuItems.Add("Sil", New EventHandler(AddressOf MenuOption2))
+                contextMenu.MenuItems.Add("Aktif Yap", New EventHandler(AddressOf lstDevicesAktif_Click))
+                contextMenu.MenuItems.Add("Pasif Yap", New EventHandler(AddressOf lstDevicesPasif_Click))
+                contextMenu.MenuItems.Add("Sil", New EventHandler(AddressOf lstDevicesSil_Click))
                 contextMenu.Show(lstDevices, e.Location)
 
             End If
         End If
     End Sub
-    Private Sub MenuOption1(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub lstDevicesPasif_Click(ByVal sender As Object, ByVal e As EventArgs)
         pasifyap()
     End Sub
-    Private Sub MenuOption2(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub lstDevicesSil_Click(ByVal sender As Object, ByVal e As EventArgs)
         sil()
     End Sub
 
@@ -986,23 +986,23 @@ Public Class Form1
         If e.Button = MouseButtons.Right Then
             If lstch.FocusedItem IsNot Nothing AndAlso lstch.FocusedItem.Bounds.Contains(e.Location) Then
                 Dim contextMenu = New ContextMenu()
-                contextMenu.MenuItems.Add("Aktif Yap", New EventHandler(AddressOf MenuOption6))
-                contextMenu.MenuItems.Add("Pasif Yap", New EventHandler(AddressOf MenuOption3))
-                contextMenu.MenuItems.Add("Sil", New EventHandler(AddressOf MenuOption4))
+                contextMenu.MenuItems.Add("Aktif Yap", New EventHandler(AddressOf lstchAktif_Click))
+                contextMenu.MenuItems.Add("Pasif Yap", New EventHandler(AddressOf lstchPasif_Click))
+                contextMenu.MenuItems.Add("Sil", New EventHandler(AddressOf lstchSil_Click))
                 contextMenu.Show(lstch, e.Location)
             End If
         End If
     End Sub
-    Private Sub MenuOption3(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub lstchPasif_Click(ByVal sender As Object, ByVal e As EventArgs)
         tmchzlarPasif()
     End Sub
-    Private Sub MenuOption4(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub lstchSil_Click(ByVal sender As Object, ByVal e As EventArgs)
         tmchzlarSil()
     End Sub
-    Private Sub MenuOption5(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub lstDevicesAktif_Click(ByVal sender As Object, ByVal e As EventArgs)
         secilenAktif()
     End Sub
-    Private Sub MenuOption6(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub lstchAktif_Click(ByVal sender As Object, ByVal e As EventArgs)
         tmchzAktifet()
     End Sub
 
