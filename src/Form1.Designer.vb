@@ -41,12 +41,12 @@ Partial Class Form1
         Me.YardımTo = New System.Windows.Forms.ToolStripMenuItem()
         Me.HakkımdaTo = New System.Windows.Forms.ToolStripMenuItem()
         Me.cihazSayisi = New System.Windows.Forms.ToolStripStatusLabel()
-        Me.l1 = New System.Windows.Forms.ToolStripStatusLabel()
+        Me.lblDeviceCount = New System.Windows.Forms.ToolStripStatusLabel()
         Me.ToolStripStatusLabel2 = New System.Windows.Forms.ToolStripStatusLabel()
         Me.KullaniciSayisi = New System.Windows.Forms.ToolStripStatusLabel()
-        Me.l2 = New System.Windows.Forms.ToolStripStatusLabel()
+        Me.lblUserCount = New System.Windows.Forms.ToolStripStatusLabel()
         Me.ToolStripStatusLabel5 = New System.Windows.Forms.ToolStripStatusLabel()
-        Me.dd1 = New System.Windows.Forms.ToolStripStatusLabel()
+        Me.lblIpWarning = New System.Windows.Forms.ToolStripStatusLabel()
         Me.Csil = New Guna.UI2.WinForms.Guna2Button()
         Me.tabp = New DevExpress.XtraBars.Navigation.TabPane()
         Me.TabP1 = New DevExpress.XtraBars.Navigation.TabNavigationPage()
@@ -250,7 +250,7 @@ Partial Class Form1
         '
         'StatusStrip1
         '
-        Me.StatusStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tdb1, Me.cihazSayisi, Me.l1, Me.ToolStripStatusLabel2, Me.KullaniciSayisi, Me.l2, Me.ToolStripStatusLabel5, Me.dd1})
+        Me.StatusStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tdb1, Me.cihazSayisi, Me.lblDeviceCount, Me.ToolStripStatusLabel2, Me.KullaniciSayisi, Me.lblUserCount, Me.ToolStripStatusLabel5, Me.lblIpWarning})
         Me.StatusStrip1.Location = New System.Drawing.Point(0, 699)
         Me.StatusStrip1.Name = "StatusStrip1"
         Me.StatusStrip1.Size = New System.Drawing.Size(925, 27)
@@ -310,12 +310,12 @@ Partial Class Form1
         Me.cihazSayisi.Size = New System.Drawing.Size(100, 22)
         Me.cihazSayisi.Text = "Cihaz Sayısı"
         '
-        'l1
+        'lblDeviceCount
         '
-        Me.l1.Font = New System.Drawing.Font("Segoe UI", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
-        Me.l1.Name = "l1"
-        Me.l1.Size = New System.Drawing.Size(19, 22)
-        Me.l1.Text = "0"
+        Me.lblDeviceCount.Font = New System.Drawing.Font("Segoe UI", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.lblDeviceCount.Name = "lblDeviceCount"
+        Me.lblDeviceCount.Size = New System.Drawing.Size(19, 22)
+        Me.lblDeviceCount.Text = "0"
         '
         'ToolStripStatusLabel2
         '
@@ -330,12 +330,12 @@ Partial Class Form1
         Me.KullaniciSayisi.Size = New System.Drawing.Size(125, 22)
         Me.KullaniciSayisi.Text = "Kullanıcı Sayısı"
         '
-        'l2
+        'lblUserCount
         '
-        Me.l2.Font = New System.Drawing.Font("Segoe UI", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
-        Me.l2.Name = "l2"
-        Me.l2.Size = New System.Drawing.Size(19, 22)
-        Me.l2.Text = "0"
+        Me.lblUserCount.Font = New System.Drawing.Font("Segoe UI", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.lblUserCount.Name = "lblUserCount"
+        Me.lblUserCount.Size = New System.Drawing.Size(19, 22)
+        Me.lblUserCount.Text = "0"
         '
         'ToolStripStatusLabel5
         '
@@ -343,12 +343,12 @@ Partial Class Form1
         Me.ToolStripStatusLabel5.Size = New System.Drawing.Size(10, 22)
         Me.ToolStripStatusLabel5.Text = "|"
         '
-        'dd1
+        'lblIpWarning
         '
-        Me.dd1.Font = New System.Drawing.Font("Segoe UI", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
-        Me.dd1.ForeColor = System.Drawing.Color.Red
-        Me.dd1.Name = "dd1"
-        Me.dd1.Size = New System.Drawing.Size(0, 22)
+        Me.lblIpWarning.Font = New System.Drawing.Font("Segoe UI", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.lblIpWarning.ForeColor = System.Drawing.Color.Red
+        Me.lblIpWarning.Name = "lblIpWarning"
+        Me.lblIpWarning.Size = New System.Drawing.Size(0, 22)
         '
         'Csil
         '
@@ -870,11 +870,11 @@ Partial Class Form1
     Friend WithEvents txtdomain As Guna.UI2.WinForms.Guna2TextBox
     Friend WithEvents StatusStrip1 As StatusStrip
     Friend WithEvents cihazSayisi As ToolStripStatusLabel
-    Friend WithEvents l1 As ToolStripStatusLabel
+    Friend WithEvents lblDeviceCount As ToolStripStatusLabel
     Friend WithEvents Csil As Guna.UI2.WinForms.Guna2Button
     Friend WithEvents ToolStripStatusLabel2 As ToolStripStatusLabel
     Friend WithEvents KullaniciSayisi As ToolStripStatusLabel
-    Friend WithEvents l2 As ToolStripStatusLabel
+    Friend WithEvents lblUserCount As ToolStripStatusLabel
     Friend WithEvents tabp As DevExpress.XtraBars.Navigation.TabPane
     Friend WithEvents TabP1 As DevExpress.XtraBars.Navigation.TabNavigationPage
     Friend WithEvents TabP2 As DevExpress.XtraBars.Navigation.TabNavigationPage
@@ -903,7 +903,7 @@ Partial Class Form1
     Friend WithEvents c5 As ColumnHeader
     Friend WithEvents co4 As ColumnHeader
     Friend WithEvents ToolStripStatusLabel5 As ToolStripStatusLabel
-    Friend WithEvents dd1 As ToolStripStatusLabel
+    Friend WithEvents lblIpWarning As ToolStripStatusLabel
     Friend WithEvents TmcAktifet As Guna.UI2.WinForms.Guna2Button
     Friend WithEvents Caktifet As Guna.UI2.WinForms.Guna2Button
     Friend WithEvents tdb1 As ToolStripDropDownButton

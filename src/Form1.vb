@@ -419,7 +419,7 @@ Public Class Form1
                     Dim computerEntry As DirectoryEntry = computer.GetDirectoryEntry()
                     ' If dNSHostName is missing this throws, and the cell keeps the "unknown"
                     ' text. If the host name is read but DNS fails, the cell shows the host name
-                    ' instead, which is what the dd1 message refers to.
+                    ' instead, which is what the lblIpWarning message refers to.
                     addressText = computerEntry.Properties("dNSHostName").Value.ToString()
                     ' Only the first IPv4 address is kept. First throws when a host has none, so
                     ' the cell falls back to the host name.
@@ -427,8 +427,8 @@ Public Class Form1
                     addressText = ipAddress.ToString()
                 Catch ex As Exception
 
-                    ' dd1 keeps this text, and no query here clears it.
-                    dd1.Text = "Bazı cihazların ip adresleri Bulunamadı.Etki Alanı Adresi alındı"
+                    ' lblIpWarning keeps this text, and no query here clears it.
+                    lblIpWarning.Text = "Bazı cihazların ip adresleri Bulunamadı.Etki Alanı Adresi alındı"
 
                 End Try
 
@@ -465,7 +465,7 @@ Public Class Form1
 
             Next
 
-            l1.Text = lstDevices.Items.Count
+            lblDeviceCount.Text = lstDevices.Items.Count
         Catch ex As Exception
             '// bağlantı sağlanamadı mesajı
             System.Windows.Forms.MessageBox.Show("Bağlantı Sağlanamadı Bilgilerinizi Kontrol Edin", "Bağlantı Hatası!",
@@ -515,7 +515,7 @@ Public Class Form1
                     addressText = ipAddress.ToString()
                 Catch ex As Exception
 
-                    dd1.Text = "Bazı cihazların ip adresleri Bulunamadı.Etki Alanı Adresi alındı"
+                    lblIpWarning.Text = "Bazı cihazların ip adresleri Bulunamadı.Etki Alanı Adresi alındı"
 
                 End Try
 
@@ -546,9 +546,9 @@ Public Class Form1
 
             Next
 
-            ' l1 is shared with the device list, so it shows the count of whichever list was
+            ' lblDeviceCount is shared with the device list, so it shows the count of whichever list was
             ' filled last.
-            l1.Text = lstch.Items.Count
+            lblDeviceCount.Text = lstch.Items.Count
         Catch ex As Exception
             System.Windows.Forms.MessageBox.Show("Bağlantı Sağlanamadı Bilgilerinizi Kontrol Edin", "Bağlantı Hatası!",
                                    System.Windows.Forms.MessageBoxButtons.OK,
@@ -740,7 +740,7 @@ Public Class Form1
             If lstuser.Items.Count = 0 Then
                 MessageBox.Show("Son " & Kcombo.SelectedItem & " gün içinde login olmayan kullanıcı yok.", "Uyarı", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             End If
-            l2.Text = lstuser.Items.Count
+            lblUserCount.Text = lstuser.Items.Count
 
         Catch ex As Exception
 

@@ -8,7 +8,7 @@ Public Class ComputerTests
             window.Form.Ccombo.SelectedItem = "30"
             window.Click(window.Form.Csorgula)
             Assert.Equal({"PC-NEW", "PC-OLD", "PC-STALE"}, MainWindow.Names(window.Form.lstDevices).OrderBy(Function(n) n))
-            Assert.Equal("3", window.Form.l1.Text)
+            Assert.Equal("3", window.Form.lblDeviceCount.Text)
             Assert.Empty(window.Messages)
         End Using
     End Sub
@@ -20,12 +20,12 @@ Public Class ComputerTests
             window.Click(window.Form.TmcSorgula)
             Dim list = window.Form.lstch
             Assert.Equal(5, list.Items.Count)
-            Assert.Equal("5", window.Form.l1.Text)
+            Assert.Equal("5", window.Form.lblDeviceCount.Text)
             Assert.Equal("127.0.0.1", MainWindow.Row(list, "PC-OLD").SubItems(1).Text)
             Assert.Equal("Aktif", MainWindow.Row(list, "PC-OLD").SubItems(2).Text)
             Assert.Equal("pc-weeks.corp.invalid", MainWindow.Row(list, "PC-WEEKS").SubItems(1).Text)
             Assert.Equal("Pasif", MainWindow.Row(list, "PC-STALE").SubItems(2).Text)
-            Assert.NotEmpty(window.Form.dd1.Text)
+            Assert.NotEmpty(window.Form.lblIpWarning.Text)
         End Using
     End Sub
 

@@ -9,7 +9,7 @@ Public Class UserTests
             window.Click(window.Form.Ksorgula)
             Assert.Equal({"burak", "deniz"}, MainWindow.Names(window.Form.lstuser).OrderBy(Function(n) n))
             Assert.Equal("Burak Stale", MainWindow.Row(window.Form.lstuser, "burak").SubItems(1).Text)
-            Assert.Equal("2", window.Form.l2.Text)
+            Assert.Equal("2", window.Form.lblUserCount.Text)
             Assert.Empty(window.Messages)
         End Using
     End Sub
